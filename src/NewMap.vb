@@ -38,8 +38,9 @@ Public Class NewMap
             ReDim mapsel(w, w)
             sauvegardes = 0
             FrmMain.AnnulerToolStripMenuItem.Enabled = False
-            ' The node label matches the new map's index in listMaps.
-            FrmMain.Arbre.Nodes(0).Nodes.Insert(FrmMain.Arbre.Nodes(0).Nodes(0).Nodes.Count - 2, "map " & Trim(Str(UBound(listMaps))))
+            ' The node goes after the maps already in the tree; its label matches the new map's
+            ' index in listMaps.
+            FrmMain.Arbre.Nodes(0).Nodes.Insert(FrmMain.Arbre.Nodes(0).Nodes.Count, "map " & Trim(Str(UBound(listMaps))))
             Me.Close()
         Else : MsgBox("La taille doit être comprise entre 10 et 50 cases.", MsgBoxStyle.Exclamation)
         End If
