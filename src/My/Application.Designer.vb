@@ -3,7 +3,6 @@ Option Explicit On
 
 Namespace My
 
-    'REMARQUE : ce fichier est tenu à jour par le Concepteur de projets (onglet Application).
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -11,7 +10,6 @@ Namespace My
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
-            Me.SaveMySettingsOnExit = True
             ' La fenêtre de démarrage se ferme dès que FrmMain est affichée.
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
         End Sub
