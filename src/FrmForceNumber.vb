@@ -53,11 +53,11 @@ Public Class FrmForceNumber
                 ' Takes the lowest dialogue number not yet in numspeciaux, from 899 numbers (9001
                 ' to 9899).
                 For nbr = 9001 To 9899
-                    Dim boolean_ As Boolean = False
+                    Dim existe As Boolean = False
                     For i = 1 To UBound(numspeciaux)
-                        If numspeciaux(i).valeur = nbr Then boolean_ = True
+                        If numspeciaux(i).valeur = nbr Then existe = True
                     Next
-                    If boolean_ = False Then
+                    If existe = False Then
                         numeroforce = nbr
                         Exit For
                     End If
@@ -85,11 +85,11 @@ Public Class FrmForceNumber
                 Dim nbr As Integer
                 ' Non-forced map changes use 9902 to 9950, which is 49 numbers.
                 For nbr = 9902 To 9950
-                    Dim boolean_ As Boolean = False
+                    Dim existe As Boolean = False
                     For i = 1 To UBound(numspeciaux)
-                        If numspeciaux(i).valeur = nbr Then boolean_ = True
+                        If numspeciaux(i).valeur = nbr Then existe = True
                     Next
-                    If boolean_ = False Then
+                    If existe = False Then
                         numeroforce = nbr
                         Exit For
                     End If
@@ -103,11 +103,11 @@ Public Class FrmForceNumber
                 Dim nbr As Integer
                 ' Forced map changes use 9951 to 9999, which is 49 numbers.
                 For nbr = 9951 To 9999
-                    Dim boolean_ As Boolean = False
+                    Dim existe As Boolean = False
                     For i = 1 To UBound(numspeciaux)
-                        If numspeciaux(i).valeur = nbr Then boolean_ = True
+                        If numspeciaux(i).valeur = nbr Then existe = True
                     Next
-                    If boolean_ = False Then
+                    If existe = False Then
                         numeroforce = nbr
                         Exit For
                     End If
