@@ -9,13 +9,13 @@ Public Class NewMap
     End Sub
 
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
-        Dim x As Integer, y As Integer, mav As Map = Nothing, c As Integer
+        Dim x As Integer, y As Integer, c As Integer
         ' Non-numeric text gives 0 and fails the range check; the box holds at most two
         ' characters.
         c = CInt(Val(taille.Text))
         If c > 9 And c < 51 Then
             w = c
-            mapP = New Map(mav, w)
+            mapP = New Map(Nothing, w)
             'Lui attribuer les terrains
             If terrain.SelectedItems.Count > 0 Then
                 ' Item keys are picture indices of 1 or more, so only a terrain entry fills the
